@@ -1,0 +1,6 @@
+Public NotInheritable Class SplashScreen1
+
+    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ApplicationTitle.Text = My.Application.Info.Title
+    End Sub
+End Class
