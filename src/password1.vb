@@ -1,6 +1,6 @@
 ''' <summary>
-''' Clicking slot N makes password2.ButtonN the only visible confirm button and shows password2, which then
-''' sends its preview to slot N.
+''' Clicking slot N makes password2.ButtonN the only visible confirm button and shows password2,
+''' which then sends its preview to slot N.
 ''' </summary>
 Public Class password1
 

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Clicking slot N makes talk_top2.ButtonN the only visible confirm button and shows talk_top2, which then
-''' sends its preview to slot N.
+''' Clicking slot N makes talk_top2.ButtonN the only visible confirm button and shows talk_top2,
+''' which then sends its preview to slot N.
 ''' </summary>
 Public Class talk_top1
 
