@@ -5,9 +5,13 @@
 Public Class password2
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        ' Cancel keeps the current preview; any other result loads the chosen file.
+        ' Cancel, or a file that is no picture, keeps the current preview; else the chosen file is loaded.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        Me.PictureBox2.Load(OpenFileDialog1.FileName)
+        Try
+            Me.PictureBox2.Load(OpenFileDialog1.FileName)
+        Catch ex As Exception
+            MsgBox("這個檔案不是可以開啟的圖片。")
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -1,9 +1,14 @@
 Public Class talk_top2
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        ' On Cancel the current preview stays as it is; any other result loads the chosen file.
+        ' On Cancel, or with a file that is no picture, the current preview stays as it is; else the
+        ' chosen file is loaded.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        PictureBox2.Load(OpenFileDialog1.FileName)
+        Try
+            PictureBox2.Load(OpenFileDialog1.FileName)
+        Catch ex As Exception
+            MsgBox("這個檔案不是可以開啟的圖片。")
+        End Try
     End Sub
 
     ''' <summary>

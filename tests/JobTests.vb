@@ -35,12 +35,13 @@ Public Class JobTests
         FillSlots(MyProject.Forms.talk_end1, Function() MyProject.Forms.talk_end2)
     End Sub
 
-    ' Slot 5 gets one image; then slot 3 is clicked and, with its picker still open, slot 2, which
-    ' must be the one that gets the next image.
+    ' Slot 5 gets one image, after a file that is no picture was picked for it; then slot 3 is
+    ' clicked and, with its picker still open, slot 2, which must be the one that gets the next image.
     Private Shared Sub FillSlots(editor As Form, picker As Func(Of Form))
         Dim first As New Bitmap(4, 4), second As New Bitmap(4, 4)
         editor.Show()
         ClickSlot(editor, 5)
+        PickNoPicture(picker())
         Confirm(picker(), first)
         ClickSlot(editor, 3)
         ClickSlot(editor, 2)
@@ -59,6 +60,26 @@ Public Class JobTests
     ' Raises the slot's Click as a mouse click on it does.
     Private Shared Sub ClickSlot(editor As Form, n As Integer)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Slot(editor, n), New Object() {EventArgs.Empty})
+    End Sub
+
+    ' Clicks the picker's preview, opens a text file in its file dialog and answers the message that
+    ' follows; the preview stays empty.
+    Private Shared Sub PickNoPicture(picker As Form)
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "no picture")
+        Dim dialog = CType(picker.GetType().GetProperty("OpenFileDialog1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(picker), OpenFileDialog)
+        dialog.FileName = path
+        Dim answer As New Timer With {.Interval = 300}
+        AddHandler answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToArray()
+                                        f.AcceptButton.PerformClick()
+                                    Next
+                                End Sub
+        answer.Start()
+        ClickSlot(picker, 2)
+        answer.Dispose()
+        IO.File.Delete(path)
+        Assert.Null(CType(picker.Controls("PictureBox2"), PictureBox).Image)
     End Sub
 
     ' Puts the image in the picker's preview and presses its one visible confirm button.
