@@ -5,7 +5,8 @@
 Public Class password2
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        ' Cancel, or a file that is no picture, keeps the current preview; else the chosen file is loaded.
+        ' Cancel, or a file that is no picture, keeps the current preview; else the chosen file is
+        ' loaded.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Try
             Me.PictureBox2.Load(OpenFileDialog1.FileName)
