@@ -4,14 +4,12 @@
 ''' </summary>
 Public Class talk_end2
     Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox2.Click
-        Dim strFileName As String
         ' Cancelling, or picking a file that is no picture, keeps the image already previewed.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Return
         Else
-            strFileName = OpenFileDialog1.FileName
             Try
-                PictureBox2.Load(strFileName)
+                PictureBox2.Load(OpenFileDialog1.FileName)
             Catch ex As Exception
                 MsgBox("這個檔案不是可以開啟的圖片。")
             End Try
