@@ -1,8 +1,8 @@
 ''' <summary>
-''' The jobs as a person does them, through the program's default form instances: the main window's
+''' What a person does with the program, through its default form instances: the main window's
 ''' buttons, then a slot click on an editor and the picker's visible confirm button.
 ''' </summary>
-Public Class JobTests
+Public Class FormTests
 
     <Fact>
     Public Sub Form0ButtonsShowTheDefaultEditors()
